@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
+    Friend WithEvents NumericUpDown6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents VFOToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ModeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StepToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PreAmpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VFOAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VFOBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ABToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SplitONToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SplitOFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents USBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LSBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WFMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RTTYToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HzToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HzToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KHzToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KHzToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KHzToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KHzToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KHzToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KHzToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KHzToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ONToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ATTONToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ATTOFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CTCSSONToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TOFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DUPToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DUPToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DUPOFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CompToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CompOFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,49 @@
+Imports System.Net.Sockets
+Imports System.Text
+Module Module1
+
+    Public FvfoSDR, OdpovedTCP As String
+    Public OffsetTX As Integer = 581605000
+    Public Korekce_OSC As Integer = 8000
+    Public PovelSDR As String = "f "
+    Public SDRport As Integer = 4533
+
+    ''' <summary>
+    ''' Opens a new connection for each command and sends PovelSDR ended by a line feed.
+    ''' </summary>
+    Public Sub SendSDR()
+
+        Try
+            Dim Poceto As Integer
+
+            ' Create a TcpClient.
+            Dim server As New System.Net.Sockets.TcpClient()
+            server.Connect("127.0.0.1", SDRport)
+
+            ' Send data to the SDR
+            Dim steamsdr As System.Net.Sockets.NetworkStream = server.GetStream()
+            Dim stringsdr As String = PovelSDR & vbLf  ' local variable for a String
+            Dim bytesdr As Byte() = System.Text.Encoding.ASCII.GetBytes(stringsdr)
+            steamsdr.Write(bytesdr, 0, bytesdr.Length)
+
+            ' 0 To 1024 makes 1025 bytes. Only what the first Read returns is kept, and a 0-byte
+            ' read stores an empty reply.
+            Dim Odpoved(0 To 1024) As Byte
+            Poceto = steamsdr.Read(Odpoved, 0, Odpoved.Length)
+            Dim DataOD As String = Encoding.ASCII.GetString(Odpoved, 0, Poceto)
+
+            OdpovedTCP = DataOD
+
+            steamsdr.Close()
+            server.Close()
+
+        Catch ee As Exception
+            ' On any failure OdpovedTCP keeps its previous value.
+            Form1.Text = "Failure:" & ee.Message
+
+        End Try
+
+    End Sub
+
+
+End Module
