@@ -15,13 +15,13 @@ Partial Public Class Form1
 
     Private Sub LoadSettings()
         Dim key As String = "HKEY_CURRENT_USER\Software\IcomPC"
-        ' GetValue returns its default only when the key exists and the value name is missing.
-        ' With no key at all it returns Nothing.
+        ' GetValue returns the given default when the value is missing (under Mono also when the
+        ' whole key is missing), so each passes its current value.
         Me.Left = CInt(My.Computer.Registry.GetValue(key, "WindowLeft", Me.Left))
         Me.Top = CInt(My.Computer.Registry.GetValue(key, "WindowTop", Me.Top))
         jmenoportu = CStr(My.Computer.Registry.GetValue(key, "jmeno_portu", ""))
-        br1 = CInt(CStr(My.Computer.Registry.GetValue(key, "Baud_Rate", "")))
-        OffsetTX = CInt(CStr(My.Computer.Registry.GetValue(key, "Transponder", "")))
+        br1 = CInt(CStr(My.Computer.Registry.GetValue(key, "Baud_Rate", br1)))
+        OffsetTX = CInt(CStr(My.Computer.Registry.GetValue(key, "Transponder", OffsetTX)))
     End Sub
 
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing

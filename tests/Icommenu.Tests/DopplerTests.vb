@@ -1,0 +1,41 @@
+Imports System.Reflection
+
+Public Class DopplerTests
+    Inherits RadioTest
+
+    Private Sub MoveSlider(value As Integer)
+        Window.TrackBar1.Value = value
+        GetType(TrackBar).GetMethod("OnScroll", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(
+            Window.TrackBar1, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub TimerTunesTheRadioFromTheSdrAndTheSliderAddsDoppler()
+        SetSdrFrequency(435000000)
+
+        Assert.Equal("FE FE 58 E0 00 00 50 60 46 01 FD", ReceivedWhileRunning(4))
+        Assert.Equal("1 4 6 6 0 5 0 0", Digits())
+        Assert.Equal("Doppler: 0", Window.Text)
+
+        Window.Button2.PerformClick()
+        Assert.Equal("", ReceivedWhileRunning(3))
+        Window.Button1.PerformClick()
+        Assert.Equal("FE FE 58 E0 00 00 50 60 46 01 FD", ReceivedWhileRunning(4))
+
+        MoveSlider(200)
+        Assert.Equal("FE FE 58 E0 00 00 32 61 46 01 FD", Received())
+        Assert.Equal("Doppler: 8200", Window.Text)
+    End Sub
+
+    <Theory>
+    <InlineData(700000000, "FE FE 58 E0 00 00 30 40 18 01 FD", "1 1 8 4 0 3 0 0")>
+    <InlineData(600000000, "FE FE 58 E0 00 00 00 00 60 00 FD", "0 6 0 0 0 0 0 0")>
+    Public Sub SdrAboveTheOffsetGivesTheDifferenceWithDopplerOrBelow100MHzTheSdrsOwnDigits(
+            sdr As Integer, frame As String, digitsShown As String)
+        SetSdrFrequency(sdr)
+        MoveSlider(0)
+
+        Assert.Equal(frame, Received())
+        Assert.Equal(digitsShown, Digits())
+    End Sub
+End Class
