@@ -24,7 +24,6 @@ Public Class StartTests
         Dim nextStart = My.MyProject.Forms.Form1
         nextStart.Show()
         Assert.Equal("IC-706: COM7/Baud: 19200, napsal: pelvelin", nextStart.Text)
-        nextStart.Close()
     End Sub
 
     <Fact>
