@@ -13,11 +13,11 @@ Module Module1
     ''' </summary>
     Public Sub SendSDR()
 
+        ' Create a TcpClient.
+        Dim server As New System.Net.Sockets.TcpClient()
         Try
             Dim Poceto As Integer
 
-            ' Create a TcpClient.
-            Dim server As New System.Net.Sockets.TcpClient()
             server.Connect("127.0.0.1", SDRport)
 
             ' Send data to the SDR
@@ -41,6 +41,9 @@ Module Module1
             ' On any failure OdpovedTCP keeps its previous value.
             Form1.Text = "Failure:" & ee.Message
 
+        Finally
+            ' A failed connect, write or read leaves no socket open.
+            server.Close()
         End Try
 
     End Sub

@@ -38,4 +38,24 @@ Public Class DopplerTests
         Assert.Equal(frame, Received())
         Assert.Equal(digitsShown, Digits())
     End Sub
+
+    <Fact>
+    Public Sub AnSdrThatRefusesLeavesNoSocketOpen()
+        Dim closedPort As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        closedPort.Start()
+        closedPort.Stop()
+        MoveSlider(0) ' opens the line to the radio, which then stays open
+        Dim openBefore = IO.Directory.GetFileSystemEntries("/proc/self/fd").Length
+        Module1.SDRport = CType(closedPort.LocalEndpoint, Net.IPEndPoint).Port
+        Try
+            For attempt = 1 To 5
+                MoveSlider(0)
+            Next
+        Finally
+            Module1.SDRport = 4533
+        End Try
+
+        Assert.StartsWith("Failure:", Window.Text)
+        Assert.Equal(openBefore, IO.Directory.GetFileSystemEntries("/proc/self/fd").Length)
+    End Sub
 End Class
