@@ -14,27 +14,24 @@ Module Module1
     Public Sub SendSDR()
 
         ' Create a TcpClient.
-        Dim server As New System.Net.Sockets.TcpClient()
+        Dim server As New TcpClient()
         Try
             Dim Poceto As Integer
 
             server.Connect("127.0.0.1", SDRport)
 
             ' Send data to the SDR
-            Dim steamsdr As System.Net.Sockets.NetworkStream = server.GetStream()
-            Dim stringsdr As String = PovelSDR & vbLf  ' local variable for a String
-            Dim bytesdr As Byte() = System.Text.Encoding.ASCII.GetBytes(stringsdr)
-            steamsdr.Write(bytesdr, 0, bytesdr.Length)
+            Dim streamsdr As NetworkStream = server.GetStream()
+            Dim bytesdr As Byte() = Encoding.ASCII.GetBytes(PovelSDR & vbLf)
+            streamsdr.Write(bytesdr, 0, bytesdr.Length)
 
             ' 0 To 1024 makes 1025 bytes. Only what the first Read returns is kept, and a 0-byte
             ' read stores an empty reply.
             Dim Odpoved(0 To 1024) As Byte
-            Poceto = steamsdr.Read(Odpoved, 0, Odpoved.Length)
-            Dim DataOD As String = Encoding.ASCII.GetString(Odpoved, 0, Poceto)
+            Poceto = streamsdr.Read(Odpoved, 0, Odpoved.Length)
+            OdpovedTCP = Encoding.ASCII.GetString(Odpoved, 0, Poceto)
 
-            OdpovedTCP = DataOD
-
-            steamsdr.Close()
+            streamsdr.Close()
             server.Close()
 
         Catch ee As Exception
