@@ -20,8 +20,8 @@ Partial Public Class Form1
         Me.Left = CInt(My.Computer.Registry.GetValue(key, "WindowLeft", Me.Left))
         Me.Top = CInt(My.Computer.Registry.GetValue(key, "WindowTop", Me.Top))
         jmenoportu = CStr(My.Computer.Registry.GetValue(key, "jmeno_portu", ""))
-        br1 = CInt(CStr(My.Computer.Registry.GetValue(key, "Baud_Rate", br1)))
-        OffsetTX = CInt(CStr(My.Computer.Registry.GetValue(key, "Transponder", OffsetTX)))
+        br1 = CInt(My.Computer.Registry.GetValue(key, "Baud_Rate", br1))
+        OffsetTX = CInt(My.Computer.Registry.GetValue(key, "Transponder", OffsetTX))
     End Sub
 
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -244,11 +244,11 @@ Partial Public Class Form1
 
         ' Bytes go out least significant pair first. Digits 4,3,5,0,0,1,2,0 give indexes 6 to 10
         ' as 0, 18, 0, 53, 4. b9 is 0, so the lowest nibble is always 0.
-        bajts(6) = CByte(b8 + b9)
-        bajts(7) = CByte(b6 + b7)
-        bajts(8) = CByte(b4 + b5)
-        bajts(9) = CByte(b2 + b3)
-        bajts(10) = CByte(b1)
+        bajts(6) = b8 + b9
+        bajts(7) = b6 + b7
+        bajts(8) = b4 + b5
+        bajts(9) = b2 + b3
+        bajts(10) = b1
         ' Lists bytes from index 10 down, the reverse of the order they are sent.
         Prikaz = "Set F (MHz): " & Str(bajts(10)) & ", " & Str(bajts(9)) & ", " & Str(bajts(8)) & ", " & Str(bajts(7)) & ", " & Str(bajts(6))
         Posli_bajty()
