@@ -113,9 +113,9 @@ Partial Public Class Form1
         SerialPort1.Write(dbajts, 1, 11)
         ' Bytes that arrive after this 100 ms wait are not read by this call.
         Threading.Thread.Sleep(100)
-        For janus As Integer = 1 To 24
+        For pozice As Integer = 1 To 24
             If SerialPort1.BytesToRead > 0 Then
-                dbajts(janus) = CByte(SerialPort1.ReadByte)
+                dbajts(pozice) = CByte(SerialPort1.ReadByte)
             End If
         Next
     End Sub
@@ -198,9 +198,9 @@ Partial Public Class Form1
     ''' the chain, because every result is 0 or at least 16.
     ''' </summary>
     Private Sub Zaklad()
-        If b0 = 0 Then B0 = 0
-        If b0 = 1 Then B0 = 16
-        If b0 = 2 Then B0 = 32
+        If b0 = 0 Then b0 = 0
+        If b0 = 1 Then b0 = 16
+        If b0 = 2 Then b0 = 32
         If b0 = 3 Then b0 = 48
         If b0 = 4 Then b0 = 64
         If b0 = 5 Then b0 = 80
