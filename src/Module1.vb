@@ -31,15 +31,12 @@ Module Module1
             Poceto = streamsdr.Read(Odpoved, 0, Odpoved.Length)
             OdpovedTCP = Encoding.ASCII.GetString(Odpoved, 0, Poceto)
 
-            streamsdr.Close()
-            server.Close()
-
         Catch ee As Exception
             ' On any failure OdpovedTCP keeps its previous value.
             Form1.Text = "Failure:" & ee.Message
 
         Finally
-            ' A failed connect, write or read leaves no socket open.
+            ' Closes the client and the stream it handed out, whether the exchange worked or failed.
             server.Close()
         End Try
 
